@@ -1,0 +1,298 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+
+''' <summary>
+''' SOAP client for the file plan design endpoint. Each public method sends one RPC-style call
+''' and unwraps the first element of the response. Callers reach it through
+''' IFilePlanDesignControllerEJBBeanService, so any change to a signature here must also be made
+''' on that interface.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="FilePlanDesignControllerEJBBeanSoapBinding", [Namespace]:="http://ibm.com")>  _
+Public Class FilePlanDesignControllerEJBBeanService
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+    Implements IFilePlanDesignControllerEJBBeanService
+    
+    ''' <summary>
+    ''' Every method names this field by the string "id" in its SoapHeaderAttribute. Renaming
+    ''' the field without changing those strings breaks the header binding. Set it before
+    ''' calling so the header goes out with each request; the direction is In only, so the
+    ''' server never writes back into it.
+    ''' </summary>
+    Public id As IRMHeader
+    
+    ''' <summary>
+    ''' Callers that talk to any server other than the local default must set Url after
+    ''' construction, because the constructor always points at localhost port 9080.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+        Me.Url = "http://localhost:9080/IRMWebServices/services/FilePlanDesignControllerEJBBean"
+    End Sub
+    
+    ''' <summary>
+    ''' Invoke looks up this method's SOAP metadata by the name string it is given. That string
+    ''' must stay equal to the method's own name, or the call fails at run time.
+    ''' </summary>
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanViewByID(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewID As Object) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanViewByIDReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getFilePlanViewByID
+        ' The id arrives as Object, marshalled as BStr for COM callers. CLng turns it into a
+        ' Long so the request carries an integer rather than text. A non-numeric string raises
+        ' InvalidCastException before any request is sent. A value outside the Long range
+        ' raises OverflowException. Fractions round to even, so "2.5" sends 2 and "3.5" sends
+        ' 4.
+        Dim results() As Object = Me.Invoke("getFilePlanViewByID", New Object() {CLng(filePlanViewID)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function addFilePlanView(ByVal filePlanViewXML As String) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanViewReturn")> Object Implements IFilePlanDesignControllerEJBBeanService.addFilePlanView
+        ' The XML string is sent exactly as given; nothing here checks that it is well formed.
+        Dim results() As Object = Me.Invoke("addFilePlanView", New Object() {filePlanViewXML})
+        ' The new view's id is converted to Long and returned boxed as Object, which the
+        ' IDispatch marshalling hands to COM callers.
+        Return CLng(results(0))
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanViewList(ByVal onlyRootNavigation As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanViewListReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getFilePlanViewList
+        ' The Boolean is passed straight through as a SOAP boolean.
+        Dim results() As Object = Me.Invoke("getFilePlanViewList", New Object() {onlyRootNavigation})
+        ' CType to String returns Nothing when the response element is nil, so callers must
+        ' allow for a null result.
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanViewByName(ByVal filePlanViewName As String) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanViewByNameReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getFilePlanViewByName
+        Dim results() As Object = Me.Invoke("getFilePlanViewByName", New Object() {filePlanViewName})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getRelationshipDefinitionByID(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal relationshipDefinitionID As Object) As <System.Xml.Serialization.SoapElementAttribute("getRelationshipDefinitionByIDReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getRelationshipDefinitionByID
+        Dim results() As Object = Me.Invoke("getRelationshipDefinitionByID", New Object() {CLng(relationshipDefinitionID)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getRelationshipDefinitionList() As <System.Xml.Serialization.SoapElementAttribute("getRelationshipDefinitionListReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getRelationshipDefinitionList
+        ' An array of length zero means the RPC call carries no parameters at all.
+        Dim results() As Object = Me.Invoke("getRelationshipDefinitionList", New Object(-1) {})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getRelationshipDefinitionListByFPViewID(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewID As Object) As <System.Xml.Serialization.SoapElementAttribute("getRelationshipDefinitionListByFPViewIDReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getRelationshipDefinitionListByFPViewID
+        ' The id is converted with the same CLng rules as in getFilePlanViewByID.
+        Dim results() As Object = Me.Invoke("getRelationshipDefinitionListByFPViewID", New Object() {CLng(filePlanViewID)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAllowedComponentDefinitionSourceList(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal viewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedComponentDefinitionSourceListReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getAllowedComponentDefinitionSourceList
+        ' The order of values in this array is the order of the RPC parameters. Swapping
+        ' definitionId and viewId would still compile and still send a valid request, but with
+        ' the ids in the wrong roles.
+        Dim results() As Object = Me.Invoke("getAllowedComponentDefinitionSourceList", New Object() {CLng(definitionId), CLng(viewId)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAllowedComponentDefinitionTargetList(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal viewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedComponentDefinitionTargetListReturn")> String Implements IFilePlanDesignControllerEJBBeanService.getAllowedComponentDefinitionTargetList
+        ' Same parameter order and conversion rules as the source-list call above.
+        Dim results() As Object = Me.Invoke("getAllowedComponentDefinitionTargetList", New Object() {CLng(definitionId), CLng(viewId)})
+        Return CType(results(0),String)
+    End Function
+End Class
+
+''' <summary>
+''' SOAP client for the file plan component endpoint. It follows the same pattern as the design
+''' controller: the "id" header is sent with every call, Invoke is driven by the method name,
+''' and results(0) holds the return value.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="FilePlanComponentControllerEJBBeanSoapBinding", [Namespace]:="http://ibm.com")>  _
+Public Class FilePlanComponentControllerEJBBeanService
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+    Implements IFilePlanComponentControllerEJBBeanService
+    
+    ''' <summary>
+    ''' This header field is bound by name in every attribute below, just as in the design
+    ''' controller.
+    ''' </summary>
+    Public id As IRMHeader
+    
+    Public Sub New()
+        MyBase.New
+        ' This default also points at localhost port 9080, so callers must override Url for
+        ' any other server.
+        Me.Url = "http://localhost:9080/IRMWebServices/services/FilePlanComponentControllerEJBBean"
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAutoClassifyString(ByVal jndiName As String, ByVal objectToAutoClassify As String) As <System.Xml.Serialization.SoapElementAttribute("getAutoClassifyStringReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getAutoClassifyString
+        ' Both strings are passed unchanged; an empty or Nothing value goes to the server as
+        ' is.
+        Dim results() As Object = Me.Invoke("getAutoClassifyString", New Object() {jndiName, objectToAutoClassify})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function addFilePlanComponent(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal filePlanXml As String, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal parentFilePlanCompID As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanComponentReturn")> Object Implements IFilePlanComponentControllerEJBBeanService.addFilePlanComponent
+        Dim results() As Object = Me.Invoke("addFilePlanComponent", New Object() {definitionId, filePlanXml, parentFilePlanCompID})
+        ' The returned id of the new component comes back as a boxed Long.
+        Return CLng(results(0))
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanComponentPrimaryViewId(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentPrimaryViewIdReturn")> Object Implements IFilePlanComponentControllerEJBBeanService.getFilePlanComponentPrimaryViewId
+        ' The result is converted with CLng, so a response that cannot be read as a number
+        ' raises an exception here instead of returning a value.
+        Dim results() As Object = Me.Invoke("getFilePlanComponentPrimaryViewId", New Object() {CLng(filePlanComponentId)})
+        Return CLng(results(0))
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanComponentById(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentByIdReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getFilePlanComponentById
+        Dim results() As Object = Me.Invoke("getFilePlanComponentById", New Object() {CLng(filePlanComponentId)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanComponentStructure(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentStructureReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getFilePlanComponentStructure
+        Dim results() As Object = Me.Invoke("getFilePlanComponentStructure", New Object() {CLng(definitionId)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getFilePlanComponentField(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, ByVal fieldName As String, ByVal includeInherited As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentFieldReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getFilePlanComponentField
+        ' The three values are positional: the id as a Long, the field name as a string, then
+        ' the Boolean flag.
+        Dim results() As Object = Me.Invoke("getFilePlanComponentField", New Object() {CLng(filePlanComponentId), fieldName, includeInherited})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Sub setFilePlanComponentField(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, ByVal fieldName As String, ByVal fieldValue As String) Implements IFilePlanComponentControllerEJBBeanService.setFilePlanComponentField
+        ' This is a Sub, so any response body is ignored. A server fault still surfaces,
+        ' because Invoke raises it as an exception.
+        Me.Invoke("setFilePlanComponentField", New Object() {CLng(filePlanComponentId), fieldName, fieldValue})
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Sub addSource(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, ByVal sourceList As String) Implements IFilePlanComponentControllerEJBBeanService.addSource
+        ' The list is sent as a single string; this method does not split or check it.
+        Me.Invoke("addSource", New Object() {CLng(filePlanComponentId), sourceList})
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Sub addTarget(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, ByVal targetList As String) Implements IFilePlanComponentControllerEJBBeanService.addTarget
+        ' The same single-string rule applies as for addSource.
+        Me.Invoke("addTarget", New Object() {CLng(filePlanComponentId), targetList})
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAllowedSourceList(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedSourceListReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getAllowedSourceList
+        ' Component id first, then view id, and both are converted with CLng.
+        Dim results() As Object = Me.Invoke("getAllowedSourceList", New Object() {CLng(filePlanComponentId), CLng(filePlanViewId)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getDescendentsCount(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewId As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getDescendentsCountReturn")> Object Implements IFilePlanComponentControllerEJBBeanService.getDescendentsCount
+        ' The count is returned as a Long boxed in Object rather than as an Integer, so a
+        ' count above Integer.MaxValue still fits.
+        Dim results() As Object = Me.Invoke("getDescendentsCount", New Object() {CLng(filePlanComponentId), CLng(filePlanViewId)})
+        Return CLng(results(0))
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAllowedTargetList(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedTargetListReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getAllowedTargetList
+        ' Same order and conversions as getAllowedSourceList.
+        Dim results() As Object = Me.Invoke("getAllowedTargetList", New Object() {CLng(filePlanComponentId), CLng(filePlanViewId)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function setSource(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal viewId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal oldSourceId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal newSourceId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal partId As Object) As <System.Xml.Serialization.SoapElementAttribute("setSourceReturn")> String Implements IFilePlanComponentControllerEJBBeanService.setSource
+        ' The five ids are all converted with CLng, in the order view, component, old source,
+        ' new source, part. If any one of them fails to convert, nothing is sent.
+        Dim results() As Object = Me.Invoke("setSource", New Object() {CLng(viewId), CLng(filePlanComponentId), CLng(oldSourceId), CLng(newSourceId), CLng(partId)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Sub setTarget(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal viewId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal oldTargetId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal newTargetId As Object) Implements IFilePlanComponentControllerEJBBeanService.setTarget
+        ' The order here is view, component, old target, new target. There is no part id here,
+        ' unlike setSource.
+        Me.Invoke("setTarget", New Object() {CLng(viewId), CLng(filePlanComponentId), CLng(oldTargetId), CLng(newTargetId)})
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAllowedLocalActionList(ByVal filePlanComponentList As String) As <System.Xml.Serialization.SoapElementAttribute("getAllowedLocalActionListReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getAllowedLocalActionList
+        ' The component list goes as one string, and the response is returned without parsing.
+        Dim results() As Object = Me.Invoke("getAllowedLocalActionList", New Object() {filePlanComponentList})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getAllowedHostActionList(ByVal hostRecordList As String, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal recordHostID As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedHostActionListReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getAllowedHostActionList
+        ' Only the record host id is converted; the list string goes through as given.
+        Dim results() As Object = Me.Invoke("getAllowedHostActionList", New Object() {hostRecordList, CLng(recordHostID)})
+        Return CType(results(0),String)
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function addFilePlanComponentToFullPath(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal filePlanXml As String, ByVal fullPath As String, ByVal dualNamingOption As Integer) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanComponentToFullPathReturn")> Object Implements IFilePlanComponentControllerEJBBeanService.addFilePlanComponentToFullPath
+        ' dualNamingOption is already an Integer and is sent without conversion, while
+        ' definitionId goes through CLng.
+        Dim results() As Object = Me.Invoke("addFilePlanComponentToFullPath", New Object() {CLng(definitionId), filePlanXml, fullPath, dualNamingOption})
+        Return CLng(results(0))
+    End Function
+    
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
+     System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
+    Public Function getEffectiveUserPermissionsList(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentID As Object) As <System.Xml.Serialization.SoapElementAttribute("getEffectiveUserPermissionsListReturn")> String Implements IFilePlanComponentControllerEJBBeanService.getEffectiveUserPermissionsList
+        ' The permissions come back as a single string, which may be Nothing if the response
+        ' element is nil.
+        Dim results() As Object = Me.Invoke("getEffectiveUserPermissionsList", New Object() {CLng(filePlanComponentID)})
+        Return CType(results(0),String)
+    End Function
+End Class
