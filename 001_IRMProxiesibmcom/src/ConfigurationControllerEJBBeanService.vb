@@ -115,3 +115,26 @@ Public Class ConfigurationControllerEJBBeanService
         Return CType(results(0), String)
     End Function
 End Class
+
+''' <summary>
+''' The members the configuration proxy implements, so callers can hold the proxy through this
+''' interface. Parameters here lack the class's MarshalAs marks.
+''' </summary>
+Public Interface IConfigurationControllerEJBBeanService
+
+    Function getHostIDByHostName(ByVal hostName As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getHostIDByHostNameReturn")> Object
+
+    Function getHostList() As <System.Xml.Serialization.SoapElementAttribute("getHostListReturn")> String
+
+    Function getHostByID(ByVal hostID As Object) As <System.Xml.Serialization.SoapElementAttribute("getHostByIDReturn")> String
+
+    Function getEngineConfigValue(ByVal key As String, ByVal type As Integer) As <System.Xml.Serialization.SoapElementAttribute("getEngineConfigValueReturn")> String
+
+    Function getEngineConfigValueList() As <System.Xml.Serialization.SoapElementAttribute("getEngineConfigValueListReturn")> String
+
+    Function getUserConfigListByUser(ByVal userID As Object, ByVal pattern As String) As <System.Xml.Serialization.SoapElementAttribute("getUserConfigListByUserReturn")> String
+
+    Function getUserConfigValue(ByVal userID As Object, ByVal key As String) As <System.Xml.Serialization.SoapElementAttribute("getUserConfigValueReturn")> String
+
+    Function getEffectiveUserConfigValue(ByVal userID As Object, ByVal key As String) As <System.Xml.Serialization.SoapElementAttribute("getEffectiveUserConfigValueReturn")> String
+End Interface

@@ -94,3 +94,22 @@ Public Class DefinitionControllerEJBBeanService
         Return CType(results(0), String)
     End Function
 End Class
+
+''' <summary>
+''' The members the definition proxy implements, with the class's signatures less its MarshalAs
+''' marks.
+''' </summary>
+Public Interface IDefinitionControllerEJBBeanService
+
+    Function getAttributeDefinitionList() As <System.Xml.Serialization.SoapElementAttribute("getAttributeDefinitionListReturn")> String
+
+    Function getAttributeDefinitionByID(ByVal attributeDefID As Object) As <System.Xml.Serialization.SoapElementAttribute("getAttributeDefinitionByIDReturn")> String
+
+    Function getAttributeDefinitionByCompDefID(ByVal compDefDefID As Object) As <System.Xml.Serialization.SoapElementAttribute("getAttributeDefinitionByCompDefIDReturn")> String
+
+    Function getComponentDefinitionById(ByVal filePlanCompDefId As Object) As <System.Xml.Serialization.SoapElementAttribute("getComponentDefinitionByIdReturn")> String
+
+    Function getComponentDefinitionList() As <System.Xml.Serialization.SoapElementAttribute("getComponentDefinitionListReturn")> String
+
+    Function getComponentDefinitionByName(ByVal definitionName As String) As <System.Xml.Serialization.SoapElementAttribute("getComponentDefinitionByNameReturn")> String
+End Interface

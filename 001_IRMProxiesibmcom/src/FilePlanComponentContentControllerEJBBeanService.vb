@@ -162,3 +162,30 @@ Public Class FilePlanComponentContentControllerEJBBeanService
         Return CType(results(0), String)
     End Function
 End Class
+
+''' <summary>
+''' The members the content proxy implements. The open methods return the stream id as a boxed
+''' Long, declared Object.
+''' </summary>
+Public Interface IFilePlanComponentContentControllerEJBBeanService
+
+    Function openContentStreamForRead(ByVal fpcId As Object, ByVal contentID As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("openContentStreamForReadReturn")> Object
+
+    Function openContentStreamForWrite(ByVal fpcId As Object, ByVal hostId As Object, ByVal contentName As String, ByVal contentProfileXML As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("openContentStreamForWriteReturn")> Object
+
+    Function readContentStream(ByVal streamId As Object, ByVal chunkSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("readContentStreamReturn")> String
+
+    Sub writeContentStream(ByVal streamId As Object, ByVal content As String)
+
+    Sub closeContentStream(ByVal streamId As Object)
+
+    Function getContentList(ByVal fpcId As Object) As <System.Xml.Serialization.SoapElementAttribute("getContentListReturn")> String
+
+    Function getContentURL(ByVal fpcID As Object, ByVal contentId As String) As <System.Xml.Serialization.SoapElementAttribute("getContentURLReturn")> String
+
+    Function getContentProfileForSearch(ByVal hostId As Object) As <System.Xml.Serialization.SoapElementAttribute("getContentProfileForSearchReturn")> String
+
+    Function getContentProfileForAdd(ByVal hostId As Object) As <System.Xml.Serialization.SoapElementAttribute("getContentProfileForAddReturn")> String
+
+    Function getComponentProfileForContent(ByVal componentDefID As Object, ByVal contentId As String, ByVal hostId As Object) As <System.Xml.Serialization.SoapElementAttribute("getComponentProfileForContentReturn")> String
+End Interface

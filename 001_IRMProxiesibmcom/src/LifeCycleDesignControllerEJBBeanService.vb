@@ -166,3 +166,42 @@ Public Class LifeCycleDesignControllerEJBBeanService
         Return CType(results(0),String)
     End Function
 End Class
+
+''' <summary>
+''' The members the lifecycle design proxy implements, with the class's signatures less its
+''' MarshalAs marks.
+''' </summary>
+Public Interface ILifeCycleDesignControllerEJBBeanService
+
+    Function getLifeCycleManagementCodeList(ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleManagementCodeListReturn")> String
+
+    Function getLifeCycleManagementCodeByName(ByVal lifeCycleManagementCodeName As String) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleManagementCodeByNameReturn")> String
+
+    Function getLifeCycleManagementCodePhaseForId(ByVal lifeCycleCodePhaseID As Object) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleManagementCodePhaseForIdReturn")> String
+
+    Function getLifeCycleManagementCodePhaseList(ByVal lifeCycleCodeID As Object) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleManagementCodePhaseListReturn")> String
+
+    Sub updateLifeCycleManagementCodePhase(ByVal lifeCycleCodePhaseID As Object, ByVal lifeCyclePhaseXML As String)
+
+    Sub addComponentToLifeCycleSuspension(ByVal lifeCycleSuspensionID As Object, ByVal filePlanComponentID As Object)
+
+    Function addLifeCycleSuspension(ByVal lifeCycleSuspensionXML As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addLifeCycleSuspensionReturn")> Object
+
+    Function getComponentListForLifeCycleSuspension(ByVal lifeCycleSuspensionID As Object) As <System.Xml.Serialization.SoapElementAttribute("getComponentListForLifeCycleSuspensionReturn")> String
+
+    Function getLifeCycleSuspensionById(ByVal lifeCycleSuspensionID As Object) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleSuspensionByIdReturn")> String
+
+    Function getLifeCycleSuspensionByName(ByVal lifeCycleSuspensionName As String) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleSuspensionByNameReturn")> String
+
+    Function getLifeCycleSuspensionList() As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleSuspensionListReturn")> String
+
+    Function getDisposalAuthorityList() As <System.Xml.Serialization.SoapElementAttribute("getDisposalAuthorityListReturn")> String
+
+    Function getLifeCycleSuspensionListForComponentId(ByVal filePlanComponentID As Object) As <System.Xml.Serialization.SoapElementAttribute("getLifeCycleSuspensionListForComponentIdReturn")> String
+
+    Function getLifeCyclePhaseDefinitionByName(ByVal lifeCyclePhaseDefName As String) As <System.Xml.Serialization.SoapElementAttribute("getLifeCyclePhaseDefinitionByNameReturn")> String
+
+    Function getLifeCyclePhaseDefinitionById(ByVal lifeCyclePhaseDefinitionID As Object) As <System.Xml.Serialization.SoapElementAttribute("getLifeCyclePhaseDefinitionByIdReturn")> String
+
+    Function getLifeCyclePhaseDefinitionList(ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getLifeCyclePhaseDefinitionListReturn")> String
+End Interface

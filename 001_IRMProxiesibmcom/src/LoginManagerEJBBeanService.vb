@@ -53,3 +53,17 @@ Public Class LoginManagerEJBBeanService
         Return CType(results(0),String)
     End Function
 End Class
+
+''' <summary>
+''' The login operations. Each login returns the client controller's service id as text.
+''' </summary>
+Public Interface ILoginManagerEJBBeanService
+
+    Function getDataSourceList() As <System.Xml.Serialization.SoapElementAttribute("getDataSourceListReturn")> String
+
+    Function integrationLogin(ByVal username As String, ByVal password As String, ByVal datasource As String, ByVal host As String, ByVal languageCode As String) As <System.Xml.Serialization.SoapElementAttribute("integrationLoginReturn")> String
+
+    Function integrationHostLogin(ByVal extUserId As String, ByVal hostId As Object, ByVal password As String, ByVal database As String, ByVal groupListXML As String, ByVal languageCode As String) As <System.Xml.Serialization.SoapElementAttribute("integrationHostLoginReturn")> String
+
+    Function integrationHostLoginByName(ByVal extUserId As String, ByVal hostName As String, ByVal password As String, ByVal database As String, ByVal groupListXML As String, ByVal languageCode As String) As <System.Xml.Serialization.SoapElementAttribute("integrationHostLoginByNameReturn")> String
+End Interface

@@ -125,6 +125,31 @@ Public Class FilePlanDesignControllerEJBBeanService
 End Class
 
 ''' <summary>
+''' The members the file plan design proxy implements. A signature changed on the class must be
+''' changed here too.
+''' </summary>
+Public Interface IFilePlanDesignControllerEJBBeanService
+
+    Function getFilePlanViewByID(ByVal filePlanViewID As Object) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanViewByIDReturn")> String
+
+    Function addFilePlanView(ByVal filePlanViewXML As String) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanViewReturn")> Object
+
+    Function getFilePlanViewList(ByVal onlyRootNavigation As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanViewListReturn")> String
+
+    Function getFilePlanViewByName(ByVal filePlanViewName As String) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanViewByNameReturn")> String
+
+    Function getRelationshipDefinitionByID(ByVal relationshipDefinitionID As Object) As <System.Xml.Serialization.SoapElementAttribute("getRelationshipDefinitionByIDReturn")> String
+
+    Function getRelationshipDefinitionList() As <System.Xml.Serialization.SoapElementAttribute("getRelationshipDefinitionListReturn")> String
+
+    Function getRelationshipDefinitionListByFPViewID(ByVal filePlanViewID As Object) As <System.Xml.Serialization.SoapElementAttribute("getRelationshipDefinitionListByFPViewIDReturn")> String
+
+    Function getAllowedComponentDefinitionSourceList(ByVal definitionId As Object, ByVal viewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedComponentDefinitionSourceListReturn")> String
+
+    Function getAllowedComponentDefinitionTargetList(ByVal definitionId As Object, ByVal viewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedComponentDefinitionTargetListReturn")> String
+End Interface
+
+''' <summary>
 ''' SOAP client for the file plan component endpoint. It follows the same pattern as the design
 ''' controller: the "id" header is sent with every call, Invoke is driven by the method name,
 ''' and results(0) holds the return value.
@@ -296,3 +321,46 @@ Public Class FilePlanComponentControllerEJBBeanService
         Return CType(results(0),String)
     End Function
 End Class
+
+''' <summary>
+''' The members the file plan component proxy implements, with the class's signatures less its
+''' MarshalAs marks.
+''' </summary>
+Public Interface IFilePlanComponentControllerEJBBeanService
+
+    Function getAutoClassifyString(ByVal jndiName As String, ByVal objectToAutoClassify As String) As <System.Xml.Serialization.SoapElementAttribute("getAutoClassifyStringReturn")> String
+
+    Function addFilePlanComponent(ByVal definitionId As Object, ByVal filePlanXml As String, ByVal parentFilePlanCompID As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanComponentReturn")> Object
+
+    Function getFilePlanComponentPrimaryViewId(ByVal filePlanComponentId As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentPrimaryViewIdReturn")> Object
+
+    Function getFilePlanComponentById(ByVal filePlanComponentId As Object) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentByIdReturn")> String
+
+    Function getFilePlanComponentStructure(ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentStructureReturn")> String
+
+    Function getFilePlanComponentField(ByVal filePlanComponentId As Object, ByVal fieldName As String, ByVal includeInherited As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getFilePlanComponentFieldReturn")> String
+
+    Sub setFilePlanComponentField(ByVal filePlanComponentId As Object, ByVal fieldName As String, ByVal fieldValue As String)
+
+    Sub addSource(ByVal filePlanComponentId As Object, ByVal sourceList As String)
+
+    Sub addTarget(ByVal filePlanComponentId As Object, ByVal targetList As String)
+
+    Function getAllowedSourceList(ByVal filePlanComponentId As Object, ByVal filePlanViewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedSourceListReturn")> String
+
+    Function getDescendentsCount(ByVal filePlanComponentId As Object, ByVal filePlanViewId As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getDescendentsCountReturn")> Object
+
+    Function getAllowedTargetList(ByVal filePlanComponentId As Object, ByVal filePlanViewId As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedTargetListReturn")> String
+
+    Function setSource(ByVal viewId As Object, ByVal filePlanComponentId As Object, ByVal oldSourceId As Object, ByVal newSourceId As Object, ByVal partId As Object) As <System.Xml.Serialization.SoapElementAttribute("setSourceReturn")> String
+
+    Sub setTarget(ByVal viewId As Object, ByVal filePlanComponentId As Object, ByVal oldTargetId As Object, ByVal newTargetId As Object)
+
+    Function getAllowedLocalActionList(ByVal filePlanComponentList As String) As <System.Xml.Serialization.SoapElementAttribute("getAllowedLocalActionListReturn")> String
+
+    Function getAllowedHostActionList(ByVal hostRecordList As String, ByVal recordHostID As Object) As <System.Xml.Serialization.SoapElementAttribute("getAllowedHostActionListReturn")> String
+
+    Function addFilePlanComponentToFullPath(ByVal definitionId As Object, ByVal filePlanXml As String, ByVal fullPath As String, ByVal dualNamingOption As Integer) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanComponentToFullPathReturn")> Object
+
+    Function getEffectiveUserPermissionsList(ByVal filePlanComponentID As Object) As <System.Xml.Serialization.SoapElementAttribute("getEffectiveUserPermissionsListReturn")> String
+End Interface

@@ -283,3 +283,70 @@ Public Class SecurityManagementControllerEJBBeanService
         Return CType(results(0),String)
     End Function
 End Class
+
+''' <summary>
+''' The members the security administration proxy implements. The add methods return the new
+''' record's id as a boxed Long, declared Object.
+''' </summary>
+Public Interface ISecurityManagementControllerEJBBeanService
+
+    Function addSecurityClassification(ByVal xml As String) As <System.Xml.Serialization.SoapElementAttribute("addSecurityClassificationReturn"), System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
+
+    Sub deleteSecurityClassification(ByVal classificationId As Object)
+
+    Sub updateSecurityClassification(ByVal classificationId As Object, ByVal xml As String)
+
+    Function getSecurityClassificationList() As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationListReturn")> String
+
+    Function addSecurityClassificationReason(ByVal xml As String) As <System.Xml.Serialization.SoapElementAttribute("addSecurityClassificationReasonReturn"), System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
+
+    Sub deleteSecurityClassificationReason(ByVal reasonId As Object)
+
+    Sub updateSecurityClassificationReason(ByVal reasonId As Object, ByVal xml As String)
+
+    Function getSecurityClassificationReasonList() As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationReasonListReturn")> String
+
+    Function addSecurityClassificationExemption(ByVal xml As String) As <System.Xml.Serialization.SoapElementAttribute("addSecurityClassificationExemptionReturn"), System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
+
+    Sub deleteSecurityClassificationExemption(ByVal exemptionId As Object)
+
+    Function getSecurityClassificationExemptionList() As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationExemptionListReturn")> String
+
+    Sub updateSecurityClassificationExemption(ByVal exemptionId As Object, ByVal xml As String)
+
+    Function addSecurityDescriptor(ByVal xml As String) As <System.Xml.Serialization.SoapElementAttribute("addSecurityDescriptorReturn"), System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
+
+    Sub deleteSecurityDescriptor(ByVal descriptorId As Object)
+
+    Function getSecurityDescriptorList() As <System.Xml.Serialization.SoapElementAttribute("getSecurityDescriptorListReturn")> String
+
+    Sub updateSecurityDescriptor(ByVal descriptorId As Object, ByVal xml As String)
+
+    Function addSecurityClassificationGuide(ByVal xml As String) As <System.Xml.Serialization.SoapElementAttribute("addSecurityClassificationGuideReturn"), System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
+
+    Sub deleteSecurityClassificationGuide(ByVal guideId As Object)
+
+    Function getSecurityClassificationGuideList() As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationGuideListReturn")> String
+
+    Sub updateSecurityClassificationGuide(ByVal guideId As Object, ByVal xml As String)
+
+    Function getSecurityClassificationByID(ByVal classificationId As Object) As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationByIDReturn")> String
+
+    Function getSecurityClassificationExemptionByID(ByVal exemptionId As Object) As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationExemptionByIDReturn")> String
+
+    Function getSecurityClassificationGuideByID(ByVal guideId As Object) As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationGuideByIDReturn")> String
+
+    Function getSecurityClassificationReasonByID(ByVal reasonId As Object) As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationReasonByIDReturn")> String
+
+    Function getSecurityDescriptorByID(ByVal descriptorId As Object) As <System.Xml.Serialization.SoapElementAttribute("getSecurityDescriptorByIDReturn")> String
+
+    Function addSecurityClassificationGuideEntry(ByVal guideId As Object, ByVal xml As String) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addSecurityClassificationGuideEntryReturn")> Object
+
+    Sub updateSecurityClassificationGuideEntry(ByVal guideEntryId As Object, ByVal xml As String)
+
+    Sub deleteSecurityClassificationGuideEntry(ByVal guideEntryId As Object)
+
+    Function getSecurityClassificationGuideEntryByID(ByVal guideEntryId As Object) As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationGuideEntryByIDReturn")> String
+
+    Function getSecurityClassificationGuideEntryList(ByVal guideId As Object, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getSecurityClassificationGuideEntryListReturn")> String
+End Interface

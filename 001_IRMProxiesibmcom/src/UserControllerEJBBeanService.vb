@@ -124,3 +124,31 @@ Public Class UserControllerEJBBeanService
         Return CType(results(0), String)
     End Function
 End Class
+
+''' <summary>
+''' The members the user proxy implements, with the class's signatures less its MarshalAs marks.
+''' </summary>
+Public Interface IUserControllerEJBBeanService
+
+    Function getGroupById(ByVal groupId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByIdReturn")> String
+
+    Function getGroupByExternalGroupId(ByVal extGroupId As String, ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByExternalGroupIdReturn")> String
+
+    Function getGroupByName(ByVal hostName As String, ByVal groupName As String, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByNameReturn")> String
+
+    Function getGroupList(ByVal fromIRM As Boolean, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer, ByVal groupType As Integer) As <System.Xml.Serialization.SoapElementAttribute("getGroupListReturn")> String
+
+    Function getGroupListByUserId(ByVal userId As Object) As <System.Xml.Serialization.SoapElementAttribute("getGroupListByUserIdReturn")> String
+
+    Function getUserById(ByVal userId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByIdReturn")> String
+
+    Function getUserByExternalUserId(ByVal extUserId As String, ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByExternalUserIdReturn")> String
+
+    Function getUserByName(ByVal hostName As String, ByVal userName As String, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByNameReturn")> String
+
+    Function getUserId() As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getUserIdReturn")> Object
+
+    Function getUserList(ByVal fromIRM As Boolean, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getUserListReturn")> String
+
+    Function getUserListByGroupId(ByVal groupId As Object, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getUserListByGroupIdReturn")> String
+End Interface
