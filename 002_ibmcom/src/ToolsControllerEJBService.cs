@@ -104,10 +104,11 @@ namespace ibm.com {
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.Out)]
-        [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
+        [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com", RequestElementName="getAuditActionList", ResponseElementName="getAuditActionListResponse")]
+        [System.Web.Services.WebMethodAttribute(MessageName="getAuditActionList1")]
     public string getAuditActionList(
                 string xml) {
-            string service = "getAuditActionList";
+            string service = "getAuditActionList1";
             object[] results = this.Invoke(service, new object[1] { xml });
             return ((string)(results[0]));
     }
