@@ -5,7 +5,6 @@
 namespace Stubs {
     using System;
     using System.Collections.Generic;
-    using System.IO;
     using System.Linq;
     using System.Net;
     using System.Text;
