@@ -183,10 +183,11 @@ namespace Stubs {
 
         string Records(string service, string op, List<string> args) {
             string verb = Regex.Match(op, "^[a-z]+").Value, kind = op.Substring(verb.Length);
-            while (Regex.IsMatch(kind, "(ById|ByID|ByName|List)$"))
-                kind = Regex.Replace(kind, "(ById|ByID|ByName|List)$", "");
+            while (Regex.IsMatch(kind, "(ById|ByID|ByName|s?List)$"))
+                kind = Regex.Replace(kind, "(ById|ByID|ByName|s?List)$", "");
+            // A kind is kept from its first add on; until then its reads, updates, deletes and lists are any other operation.
             SortedDictionary<long, string> kept;
-            if (!records.TryGetValue(service + "/" + kind, out kept))
+            if (!records.TryGetValue(service + "/" + kind, out kept) && verb == "add")
                 records[service + "/" + kind] = kept = new SortedDictionary<long, string>();
             long id = 0;
             bool byId = args.Count > 0 && long.TryParse(args[0], out id);
@@ -206,7 +207,7 @@ namespace Stubs {
                 throw new Fault(service + ": no field " + string.Join(" ", args));
             }
             bool read = verb == "get" && Regex.IsMatch(op, "(ById|ByID)$");
-            if (byId && (read || verb == "update" || verb == "delete" || verb == "remove")) {
+            if (kept != null && byId && (read || verb == "update" || verb == "delete" || verb == "remove")) {
                 string record;
                 if (!kept.TryGetValue(id, out record))
                     throw new Fault(service + ": no " + kind + " with id " + id);
@@ -216,7 +217,7 @@ namespace Stubs {
                     kept.Remove(id);
                 return read ? record : "";
             }
-            if (verb == "get" && op.EndsWith("List"))
+            if (kept != null && verb == "get" && op.EndsWith("List"))
                 return "<list>" + string.Concat(kept.Values.Select(r => r.StartsWith("<") ? r : Escape(r))) + "</list>";
             return Other(service, op, args);
         }

@@ -57,8 +57,8 @@ Public Class JobTests
     Public Sub Configuration()
         Dim configuration As IConfigurationControllerEJBBeanService = New ConfigurationControllerEJBBeanService() With {
             .Url = BaseUrl & "ConfigurationControllerEJBBean", .id = Header(Client.getConfigurationControllerAsString())}
-        Assert.Equal("<list></list>", configuration.getHostList())
-        Assert.Throws(Of SoapException)(Function() configuration.getHostByID(5))
+        Assert.Equal("getHostList", configuration.getHostList())
+        Assert.Equal("getHostByID 5", configuration.getHostByID(5))
         Assert.Equal("getEngineConfigValue barcode 3", configuration.getEngineConfigValue("barcode", 3))
         Assert.Equal("getUserConfigValue 7 theme", configuration.getUserConfigValue(7, "theme"))
     End Sub
@@ -68,8 +68,8 @@ Public Class JobTests
         Dim definitions As IDefinitionControllerEJBBeanService = New DefinitionControllerEJBBeanService() With {
             .Url = BaseUrl & "DefinitionControllerEJBBean", .id = Header(Client.getDefinitionControllerAsString())}
         Assert.Equal("getComponentDefinitionByName Folder", definitions.getComponentDefinitionByName("Folder"))
-        Assert.Equal("<list></list>", definitions.getAttributeDefinitionList())
-        Assert.Throws(Of SoapException)(Function() definitions.getComponentDefinitionById(99))
+        Assert.Equal("getAttributeDefinitionList", definitions.getAttributeDefinitionList())
+        Assert.Equal("getComponentDefinitionById 99", definitions.getComponentDefinitionById(99))
     End Sub
 
     <Fact>
@@ -80,7 +80,7 @@ Public Class JobTests
         content.writeContentStream(stream, "hello")
         Assert.Equal("readContentStream " & stream & " 512", content.readContentStream(stream, 512))
         content.closeContentStream(stream)
-        Assert.Equal("<list></list>", content.getContentList(7))
+        Assert.Equal("getContentList 7", content.getContentList(7))
     End Sub
 
     <Fact>
@@ -100,7 +100,7 @@ Public Class JobTests
         Dim view As Object = design.addFilePlanView("<view>Main</view>")
         Assert.Equal("<view>Main</view>", design.getFilePlanViewByID(view))
         Assert.Equal("<list><view>Main</view></list>", design.getFilePlanViewList(True))
-        Assert.Throws(Of SoapException)(Function() design.getRelationshipDefinitionByID(view))
+        Assert.Equal("getRelationshipDefinitionByID " & view, design.getRelationshipDefinitionByID(view))
     End Sub
 
     <Fact>
@@ -118,6 +118,7 @@ Public Class JobTests
             .Url = BaseUrl & "NavigationControllerEJBBean", .id = Header(Client.getNavigationControllerAsString())}
         Assert.Equal("getFilePlanComponentIdListByFullPath /Finance 1", navigation.getFilePlanComponentIdListByFullPath("/Finance", 1))
         Assert.Equal("getBeanId", navigation.getBeanId())
+        Assert.Equal("getFullPathById 3 4 1", navigation.getFullPathById(3, 4, 1))
     End Sub
 
     <Fact>
@@ -150,6 +151,6 @@ Public Class JobTests
             .Url = BaseUrl & "UserControllerEJBBean", .id = Header(Client.getUserControllerAsString())}
         Assert.Equal("getUserByName desk jane false", users.getUserByName("desk", "jane", False))
         Assert.Equal("getGroupByName desk clerks true", users.getGroupByName("desk", "clerks", True))
-        Assert.Equal("<list></list>", users.getUserList(True, "", 0, 10))
+        Assert.Equal("getUserList true  0 10", users.getUserList(True, "", 0, 10))
     End Sub
 End Class

@@ -26,7 +26,7 @@ Public Class RuleTests
         Assert.Throws(Of SoapException)(Function() security.getEffectiveUserSecurityDescriptors())
         Dim design As IComponentDesignControllerEJBBeanService = New ComponentDesignControllerEJBBeanService() With {
             .Url = BaseUrl & "ComponentDesignControllerEJBBean", .id = Header(client.getComponentDesignControllerAsString())}
-        Assert.Equal("<list></list>", design.getProfileList())
+        Assert.Equal("getProfileList", design.getProfileList())
         client.logout()
         Assert.Throws(Of SoapException)(Function() design.getProfileList())
     End Sub

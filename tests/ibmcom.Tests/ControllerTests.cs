@@ -59,7 +59,7 @@ public class ControllerTests : StandIn {
         content.writeContentStream(stream, "hello");
         Assert.Equal("readContentStream " + stream + " 512", content.readContentStream(stream, 512));
         Assert.Equal("getContentURL 7 minutes.txt", content.getContentURL(7, "minutes.txt"));
-        Assert.Equal("<list></list>", content.getContentList(7));
+        Assert.Equal("getContentList 7", content.getContentList(7));
     }
 
     [Fact]
@@ -88,7 +88,7 @@ public class ControllerTests : StandIn {
         ImportExportControllerEJBService importExport = factory.getImportExportController();
         long first = importExport.add(3, "<record>a</record>", 0, 0, "/a");
         Assert.NotEqual(first, importExport.add(3, "<record>b</record>", 0, 0, "/b"));
-        Assert.Equal("<list></list>", importExport.getExportSchemaList());
+        Assert.Equal("getExportSchemaList", importExport.getExportSchemaList());
     }
 
     [Fact]
@@ -106,6 +106,7 @@ public class ControllerTests : StandIn {
         NavigationControllerEJBService navigation = factory.getNavigationController();
         Assert.Equal("getFilePlanComponentIdListByFullPath /Finance/Budget 1", navigation.getFilePlanComponentIdListByFullPath("/Finance/Budget", 1));
         Assert.Equal("getPartitionIdListByFullPath /Finance 2", navigation.getPartitionIdListByFullPath("/Finance", 2));
+        Assert.Equal("getFullPathById 6 3 1", navigation.getFullPathById(6, 3, 1));
     }
 
     [Fact]
@@ -160,8 +161,8 @@ public class ControllerTests : StandIn {
     [Fact]
     public void Tools() {
         ToolsControllerEJBService tools = factory.getToolsController();
-        Assert.Equal("<list></list>", tools.getAuditActionList());
-        Assert.Equal("<list></list>", tools.getAuditActionList("<filter/>"));
+        Assert.Equal("getAuditActionList", tools.getAuditActionList());
+        Assert.Equal("getAuditActionList <from>2026</from>", tools.getAuditActionList("<from>2026</from>"));
         long rule = tools.addAutoClassifyRule("<rule>*.pdf</rule>");
         Assert.Equal("<rule>*.pdf</rule>", tools.getAutoClassifyRuleByID(rule));
     }
