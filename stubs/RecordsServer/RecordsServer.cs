@@ -185,7 +185,6 @@ namespace Stubs {
             string verb = Regex.Match(op, "^[a-z]+").Value, kind = op.Substring(verb.Length);
             while (Regex.IsMatch(kind, "(ById|ByID|ByName|s?List)$"))
                 kind = Regex.Replace(kind, "(ById|ByID|ByName|s?List)$", "");
-            // A kind is kept from its first add on; until then its reads, updates, deletes and lists are any other operation.
             SortedDictionary<long, string> kept;
             if (!records.TryGetValue(service + "/" + kind, out kept) && verb == "add")
                 records[service + "/" + kind] = kept = new SortedDictionary<long, string>();
@@ -206,8 +205,11 @@ namespace Stubs {
                         return value;
                 throw new Fault(service + ": no field " + string.Join(" ", args));
             }
+            // A kind is kept from its first add on; until then its reads, updates, deletes and lists are any other operation.
+            if (kept == null)
+                return Other(service, op, args);
             bool read = verb == "get" && Regex.IsMatch(op, "(ById|ByID)$");
-            if (kept != null && byId && (read || verb == "update" || verb == "delete" || verb == "remove")) {
+            if (byId && (read || verb == "update" || verb == "delete" || verb == "remove")) {
                 string record;
                 if (!kept.TryGetValue(id, out record))
                     throw new Fault(service + ": no " + kind + " with id " + id);
@@ -217,7 +219,7 @@ namespace Stubs {
                     kept.Remove(id);
                 return read ? record : "";
             }
-            if (kept != null && verb == "get" && op.EndsWith("List"))
+            if (verb == "get" && op.EndsWith("List"))
                 return "<list>" + string.Concat(kept.Values.Select(r => r.StartsWith("<") ? r : Escape(r))) + "</list>";
             return Other(service, op, args);
         }
