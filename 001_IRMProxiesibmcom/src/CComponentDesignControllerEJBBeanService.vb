@@ -47,14 +47,14 @@ Public Class ComponentDesignControllerEJBBeanService
     End Function
     
     ''' <summary>
-    ''' Id parameters are typed Object. MarshalAs BStr only affects COM callers; the SOAP
-    ''' serializer writes the xsi:type from the value's runtime type, so a String id and an
-    ''' Integer id produce different requests.
+    ''' Id parameters are typed Object. MarshalAs BStr only affects COM callers; each id is
+    ''' converted with CLng before sending, so a String id and an Integer id produce the same
+    ''' request.
     ''' </summary>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)>  _
     Public Function getPickListById(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object) As <System.Xml.Serialization.SoapElementAttribute("getPickListByIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getPickListById
-        Dim results() As Object = Me.Invoke("getPickListById", New Object() {pickListId})
+        Dim results() As Object = Me.Invoke("getPickListById", New Object() {CLng(pickListId)})
         ' results(0) is the only return part; a nil return comes back as Nothing, not an empty
         ' string.
         Return CType(results(0),String)
@@ -73,13 +73,12 @@ Public Class ComponentDesignControllerEJBBeanService
     End Function
     
     ''' <summary>
-    ''' filePlanCompDefID is sent like the other Object ids, with the type of whatever value the
-    ''' caller boxes.
+    ''' filePlanCompDefID is converted with CLng like the other Object ids.
     ''' </summary>
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getEmptyProfile(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanCompDefID As Object) As <System.Xml.Serialization.SoapElementAttribute("getEmptyProfileReturn")> String Implements IComponentDesignControllerEJBBeanService.getEmptyProfile
-        Dim results() As Object = Me.Invoke("getEmptyProfile", New Object() {filePlanCompDefID})
+        Dim results() As Object = Me.Invoke("getEmptyProfile", New Object() {CLng(filePlanCompDefID)})
         Return CType(results(0),String)
     End Function
     
@@ -104,14 +103,14 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getProfileImageById(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object) As <System.Xml.Serialization.SoapElementAttribute("getProfileImageByIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getProfileImageById
-        Dim results() As Object = Me.Invoke("getProfileImageById", New Object() {profileId})
+        Dim results() As Object = Me.Invoke("getProfileImageById", New Object() {CLng(profileId)})
         Return CType(results(0),String)
     End Function
     
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getProfileById(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object) As <System.Xml.Serialization.SoapElementAttribute("getProfileByIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getProfileById
-        Dim results() As Object = Me.Invoke("getProfileById", New Object() {profileId})
+        Dim results() As Object = Me.Invoke("getProfileById", New Object() {CLng(profileId)})
         Return CType(results(0),String)
     End Function
     
@@ -131,7 +130,7 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)>  _
     Public Function getProfileListByComponentDefinitionId(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitonId As Object) As <System.Xml.Serialization.SoapElementAttribute("getProfileListByComponentDefinitionIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getProfileListByComponentDefinitionId
-        Dim results() As Object = Me.Invoke("getProfileListByComponentDefinitionId", New Object() {definitonId})
+        Dim results() As Object = Me.Invoke("getProfileListByComponentDefinitionId", New Object() {CLng(definitonId)})
         Return CType(results(0),String)
     End Function
     
@@ -152,14 +151,14 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)>  _
     Public Function getDefaultImageById(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object) As <System.Xml.Serialization.SoapElementAttribute("getDefaultImageByIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getDefaultImageById
-        Dim results() As Object = Me.Invoke("getDefaultImageById", New Object() {defaultId})
+        Dim results() As Object = Me.Invoke("getDefaultImageById", New Object() {CLng(defaultId)})
         Return CType(results(0),String)
     End Function
     
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)>  _
     Public Function getDefaultById(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object) As <System.Xml.Serialization.SoapElementAttribute("getDefaultByIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getDefaultById
-        Dim results() As Object = Me.Invoke("getDefaultById", New Object() {defaultId})
+        Dim results() As Object = Me.Invoke("getDefaultById", New Object() {CLng(defaultId)})
         Return CType(results(0),String)
     End Function
     
@@ -173,7 +172,7 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getDefaultListByDefinitionId(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("getDefaultListByDefinitionIdReturn")> String Implements IComponentDesignControllerEJBBeanService.getDefaultListByDefinitionId
-        Dim results() As Object = Me.Invoke("getDefaultListByDefinitionId", New Object() {definitionId})
+        Dim results() As Object = Me.Invoke("getDefaultListByDefinitionId", New Object() {CLng(definitionId)})
         Return CType(results(0),String)
     End Function
     
@@ -184,7 +183,7 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)>  _
     Public Function getDefaultListForUserGroup(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("getDefaultListForUserGroupReturn")> String Implements IComponentDesignControllerEJBBeanService.getDefaultListForUserGroup
-        Dim results() As Object = Me.Invoke("getDefaultListForUserGroup", New Object() {userId, definitionId})
+        Dim results() As Object = Me.Invoke("getDefaultListForUserGroup", New Object() {CLng(userId), CLng(definitionId)})
         Return CType(results(0),String)
     End Function
     
@@ -194,7 +193,7 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)>  _
     Public Function getProfileListForUserGroup(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("getProfileListForUserGroupReturn")> String Implements IComponentDesignControllerEJBBeanService.getProfileListForUserGroup
-        Dim results() As Object = Me.Invoke("getProfileListForUserGroup", New Object() {userId, definitionId})
+        Dim results() As Object = Me.Invoke("getProfileListForUserGroup", New Object() {CLng(userId), CLng(definitionId)})
         Return CType(results(0),String)
     End Function
     
@@ -205,7 +204,7 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getPickListEntryList(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getPickListEntryListReturn")> String Implements IComponentDesignControllerEJBBeanService.getPickListEntryList
-        Dim results() As Object = Me.Invoke("getPickListEntryList", New Object() {pickListId, blockStart, blockSize})
+        Dim results() As Object = Me.Invoke("getPickListEntryList", New Object() {CLng(pickListId), blockStart, blockSize})
         Return CType(results(0),String)
     End Function
     
@@ -215,7 +214,7 @@ Public Class ComponentDesignControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getPickListEntryListForUser(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object) As <System.Xml.Serialization.SoapElementAttribute("getPickListEntryListForUserReturn")> String Implements IComponentDesignControllerEJBBeanService.getPickListEntryListForUser
-        Dim results() As Object = Me.Invoke("getPickListEntryListForUser", New Object() {pickListId, userId})
+        Dim results() As Object = Me.Invoke("getPickListEntryListForUser", New Object() {CLng(pickListId), CLng(userId)})
         Return CType(results(0),String)
     End Function
 End Class

@@ -42,8 +42,8 @@ Public Class LoginManagerEJBBeanService
 
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function integrationHostLogin(ByVal extUserId As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal hostId As Object, ByVal password As String, ByVal database As String, ByVal groupListXML As String, ByVal languageCode As String) As <System.Xml.Serialization.SoapElementAttribute("integrationHostLoginReturn")> String Implements ILoginManagerEJBBeanService.integrationHostLogin
-        ' hostId is marshalled as a BSTR for COM callers and sent without conversion.
-        Dim results() As Object = Me.Invoke("integrationHostLogin", New Object() {extUserId, hostId, password, database, groupListXML, languageCode})
+        ' hostId is marshalled as a BSTR for COM callers and converted to Long before sending.
+        Dim results() As Object = Me.Invoke("integrationHostLogin", New Object() {extUserId, CLng(hostId), password, database, groupListXML, languageCode})
         Return CType(results(0),String)
     End Function
 

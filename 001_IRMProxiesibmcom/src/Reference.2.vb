@@ -186,7 +186,7 @@ Public Class FilePlanComponentControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function addFilePlanComponent(<System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal filePlanXml As String, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal parentFilePlanCompID As Object) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("addFilePlanComponentReturn")> Object Implements IFilePlanComponentControllerEJBBeanService.addFilePlanComponent
-        Dim results() As Object = Me.Invoke("addFilePlanComponent", New Object() {definitionId, filePlanXml, parentFilePlanCompID})
+        Dim results() As Object = Me.Invoke("addFilePlanComponent", New Object() {CLng(definitionId), filePlanXml, CLng(parentFilePlanCompID)})
         ' The returned id of the new component comes back as a boxed Long.
         Return CLng(results(0))
     End Function

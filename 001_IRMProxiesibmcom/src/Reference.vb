@@ -69,14 +69,14 @@ Public Class NavigationControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getSourceList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getSourceListReturn")> String Implements INavigationControllerEJBBeanService.getSourceList
-        Dim results() As Object = Me.Invoke("getSourceList", New Object() {filePlanViewId, filePlanComponentId, blockStart, blockSize})
+        Dim results() As Object = Me.Invoke("getSourceList", New Object() {CType(filePlanViewId,Long), CType(filePlanComponentId,Long), blockStart, blockSize})
         Return CType(results(0),String)
     End Function
 
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getFullPathListById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal fileComponentId As Object, ByVal [option] As Integer) As <System.Xml.Serialization.SoapElementAttribute("getFullPathListByIdReturn")> String Implements INavigationControllerEJBBeanService.getFullPathListById
-        Dim results() As Object = Me.Invoke("getFullPathListById", New Object() {fileComponentId, [option]})
+        Dim results() As Object = Me.Invoke("getFullPathListById", New Object() {CType(fileComponentId,Long), [option]})
         Return CType(results(0),String)
     End Function
 

@@ -39,7 +39,7 @@ Public Class SecurityControllerEJBBeanService
         ' Invoke finds the method by this name, so the string must match the method's own
         ' name. The array is mapped to its parameters by position, so its order must follow
         ' the signature.
-        Dim results() As Object = Me.Invoke("getEffectiveAttributePermissions", New Object() {definitionId})
+        Dim results() As Object = Me.Invoke("getEffectiveAttributePermissions", New Object() {CType(definitionId,Long)})
         ' A Nothing result stays Nothing after the String conversion, so callers must allow
         ' for a null return.
         Return CType(results(0),String)
@@ -48,7 +48,7 @@ Public Class SecurityControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub setAttributePermissions(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal listXML As String) Implements ISecurityControllerEJBBeanService.setAttributePermissions
-        Me.Invoke("setAttributePermissions", New Object() {definitionId, listXML})
+        Me.Invoke("setAttributePermissions", New Object() {CType(definitionId,Long), listXML})
     End Sub
     
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
@@ -56,7 +56,7 @@ Public Class SecurityControllerEJBBeanService
     Public Function getAttributePermissions(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal attributeDefId As Object, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getAttributePermissionsReturn")> String Implements ISecurityControllerEJBBeanService.getAttributePermissions
         ' The array order must match the parameters: attributeDefId, filter, blockStart,
         ' blockSize. Swapping the two integers would still compile.
-        Dim results() As Object = Me.Invoke("getAttributePermissions", New Object() {attributeDefId, filter, blockStart, blockSize})
+        Dim results() As Object = Me.Invoke("getAttributePermissions", New Object() {CType(attributeDefId,Long), filter, blockStart, blockSize})
         Return CType(results(0),String)
     End Function
     
@@ -64,9 +64,7 @@ Public Class SecurityControllerEJBBeanService
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub deleteAttributePermissions(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal listXML As String) Implements ISecurityControllerEJBBeanService.deleteAttributePermissions
         ' definitionId is converted to Long before the call, so a value that cannot convert
-        ' throws InvalidCastException here and nothing is sent. setAttributePermissions and
-        ' getEffectiveAttributePermissions pass the same parameter unconverted, so the wire
-        ' type can differ between these calls.
+        ' throws InvalidCastException here and nothing is sent.
         Me.Invoke("deleteAttributePermissions", New Object() {CType(definitionId,Long), listXML})
     End Sub
     
@@ -91,7 +89,7 @@ Public Class SecurityControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function hasSufficientSecurityDescriptors(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal fpcId As Object) As <System.Xml.Serialization.SoapElementAttribute("hasSufficientSecurityDescriptorsReturn")> Boolean Implements ISecurityControllerEJBBeanService.hasSufficientSecurityDescriptors
-        Dim results() As Object = Me.Invoke("hasSufficientSecurityDescriptors", New Object() {userId, fpcId})
+        Dim results() As Object = Me.Invoke("hasSufficientSecurityDescriptors", New Object() {CType(userId,Long), CType(fpcId,Long)})
         ' Under Option Strict Off, a Nothing result converts to False, so a missing return
         ' value reads the same as "not sufficient".
         Return CType(results(0),Boolean)
@@ -100,7 +98,7 @@ Public Class SecurityControllerEJBBeanService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getMissingSecurityDescriptors(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal fpcId As Object) As <System.Xml.Serialization.SoapElementAttribute("getMissingSecurityDescriptorsReturn")> String Implements ISecurityControllerEJBBeanService.getMissingSecurityDescriptors
-        Dim results() As Object = Me.Invoke("getMissingSecurityDescriptors", New Object() {userId, fpcId})
+        Dim results() As Object = Me.Invoke("getMissingSecurityDescriptors", New Object() {CType(userId,Long), CType(fpcId,Long)})
         Return CType(results(0),String)
     End Function
     

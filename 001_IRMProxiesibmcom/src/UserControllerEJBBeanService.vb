@@ -41,7 +41,7 @@ Public Class UserControllerEJBBeanService
         ' Invoke finds this method's SOAP metadata by the name string, so renaming the
         ' function without changing the string breaks the call. The array order must follow
         ' the parameter list, because RPC parameters are serialized by position.
-        Dim results() As Object = Me.Invoke("getGroupById", New Object() {groupId, checkAccess})
+        Dim results() As Object = Me.Invoke("getGroupById", New Object() {CLng(groupId), checkAccess})
         ' The first element of the result array is the return part. If the server returns nil,
         ' this yields Nothing rather than an empty string.
         Return CType(results(0), String)
@@ -50,7 +50,7 @@ Public Class UserControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupByExternalGroupId(ByVal extGroupId As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByExternalGroupIdReturn")> String Implements IUserControllerEJBBeanService.getGroupByExternalGroupId
-        Dim results() As Object = Me.Invoke("getGroupByExternalGroupId", New Object() {extGroupId, hostId, checkAccess})
+        Dim results() As Object = Me.Invoke("getGroupByExternalGroupId", New Object() {extGroupId, CLng(hostId), checkAccess})
         Return CType(results(0), String)
     End Function
 
@@ -73,21 +73,21 @@ Public Class UserControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupListByUserId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object) As <System.Xml.Serialization.SoapElementAttribute("getGroupListByUserIdReturn")> String Implements IUserControllerEJBBeanService.getGroupListByUserId
-        Dim results() As Object = Me.Invoke("getGroupListByUserId", New Object() {userId})
+        Dim results() As Object = Me.Invoke("getGroupListByUserId", New Object() {CLng(userId)})
         Return CType(results(0), String)
     End Function
 
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByIdReturn")> String Implements IUserControllerEJBBeanService.getUserById
-        Dim results() As Object = Me.Invoke("getUserById", New Object() {userId, checkAccess})
+        Dim results() As Object = Me.Invoke("getUserById", New Object() {CLng(userId), checkAccess})
         Return CType(results(0), String)
     End Function
 
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserByExternalUserId(ByVal extUserId As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByExternalUserIdReturn")> String Implements IUserControllerEJBBeanService.getUserByExternalUserId
-        Dim results() As Object = Me.Invoke("getUserByExternalUserId", New Object() {extUserId, hostId, checkAccess})
+        Dim results() As Object = Me.Invoke("getUserByExternalUserId", New Object() {extUserId, CLng(hostId), checkAccess})
         Return CType(results(0), String)
     End Function
 
@@ -120,7 +120,7 @@ Public Class UserControllerEJBBeanService
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserListByGroupId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal groupId As Object, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getUserListByGroupIdReturn")> String Implements IUserControllerEJBBeanService.getUserListByGroupId
-        Dim results() As Object = Me.Invoke("getUserListByGroupId", New Object() {groupId, filter, blockStart, blockSize})
+        Dim results() As Object = Me.Invoke("getUserListByGroupId", New Object() {CLng(groupId), filter, blockStart, blockSize})
         Return CType(results(0), String)
     End Function
 End Class

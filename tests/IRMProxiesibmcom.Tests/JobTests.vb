@@ -23,6 +23,7 @@ Public Class JobTests
         Next
         Assert.Equal(3, sessions.Distinct().Count())
         Assert.Throws(Of SoapException)(Function() login.integrationLogin("jane", "two", DataSource, "desk", "en"))
+        Assert.Throws(Of InvalidCastException)(Function() login.integrationHostLogin("jane-ext", "host 4", "hostpw", DataSource, "<groups/>", "en"))
     End Sub
 
     <Fact>
@@ -51,6 +52,7 @@ Public Class JobTests
         Assert.Equal("<list>Colours 1</list>", design.getPickListList(0, 10))
         Assert.Equal("getProfileByName Folder short", design.getProfileByName("Folder", "short"))
         Assert.Equal("getDefaultByName Folder today", design.getDefaultByName("Folder", "today"))
+        Assert.Equal("getProfileListForUserGroup 42 7", design.getProfileListForUserGroup("042", "007"))
     End Sub
 
     <Fact>
@@ -91,6 +93,7 @@ Public Class JobTests
         Assert.Equal("<folder>Budget</folder>", components.getFilePlanComponentById(folder))
         components.setFilePlanComponentField(folder, "title", "Budget 2027")
         Assert.Equal("Budget 2027", components.getFilePlanComponentField(folder, "title", False))
+        Assert.Equal("42 Budget 7", components.getFilePlanComponentById(components.addFilePlanComponent("042", "Budget", "007")))
     End Sub
 
     <Fact>
@@ -119,6 +122,7 @@ Public Class JobTests
         Assert.Equal("getFilePlanComponentIdListByFullPath /Finance 1", navigation.getFilePlanComponentIdListByFullPath("/Finance", 1))
         Assert.Equal("getBeanId", navigation.getBeanId())
         Assert.Equal("getFullPathById 3 4 1", navigation.getFullPathById(3, 4, 1))
+        Assert.Equal("getFullPathListById 42 1", navigation.getFullPathListById("042", 1))
     End Sub
 
     <Fact>
@@ -128,7 +132,7 @@ Public Class JobTests
         Dim security As ISecurityControllerEJBBeanService = New SecurityControllerEJBBeanService() With {
             .Url = BaseUrl & "SecurityControllerEJBBean", .id = Header(Client.getSecurityControllerAsString())}
         Assert.True(security.hasSufficientSecurityDescriptors(management.addSecurityClassification("<classification/>"), 4))
-        Assert.Equal("getEffectiveAttributePermissions 12", security.getEffectiveAttributePermissions(12))
+        Assert.Equal("getEffectiveAttributePermissions 12", security.getEffectiveAttributePermissions("012"))
     End Sub
 
     <Fact>
@@ -152,5 +156,6 @@ Public Class JobTests
         Assert.Equal("getUserByName desk jane false", users.getUserByName("desk", "jane", False))
         Assert.Equal("getGroupByName desk clerks true", users.getGroupByName("desk", "clerks", True))
         Assert.Equal("getUserList true  0 10", users.getUserList(True, "", 0, 10))
+        Assert.Equal("getUserById 42 true", users.getUserById("042", True))
     End Sub
 End Class
