@@ -22,9 +22,8 @@ Public Class UserControllerEJBBeanService
     Implements IUserControllerEJBBeanService
 
     ''' <summary>
-    ''' Every method below maps the response's "id" SOAP header into this field. Because the
-    ''' direction is Out, the field is overwritten from each reply rather than read when a
-    ''' request is built.
+    ''' Every method below sends this field as the request's "id" SOAP header. The direction is
+    ''' In, so set it before calling; the server never writes back into it.
     ''' </summary>
     Public id As IRMHeader
 
@@ -35,7 +34,7 @@ Public Class UserControllerEJBBeanService
         Me.Url = "http://localhost:9080/IRMWebServices/services/UserControllerEJBBean"
     End Sub
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal groupId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByIdReturn")> String Implements IUserControllerEJBBeanService.getGroupById
         ' Invoke finds this method's SOAP metadata by the name string, so renaming the
@@ -47,21 +46,21 @@ Public Class UserControllerEJBBeanService
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupByExternalGroupId(ByVal extGroupId As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByExternalGroupIdReturn")> String Implements IUserControllerEJBBeanService.getGroupByExternalGroupId
         Dim results() As Object = Me.Invoke("getGroupByExternalGroupId", New Object() {extGroupId, CLng(hostId), checkAccess})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupByName(ByVal hostName As String, ByVal groupName As String, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getGroupByNameReturn")> String Implements IUserControllerEJBBeanService.getGroupByName
         Dim results() As Object = Me.Invoke("getGroupByName", New Object() {hostName, groupName, checkAccess})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupList(ByVal fromIRM As Boolean, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer, ByVal groupType As Integer) As <System.Xml.Serialization.SoapElementAttribute("getGroupListReturn")> String Implements IUserControllerEJBBeanService.getGroupList
         ' The paging values blockStart and blockSize and the groupType code are passed through
@@ -70,35 +69,35 @@ Public Class UserControllerEJBBeanService
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getGroupListByUserId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object) As <System.Xml.Serialization.SoapElementAttribute("getGroupListByUserIdReturn")> String Implements IUserControllerEJBBeanService.getGroupListByUserId
         Dim results() As Object = Me.Invoke("getGroupListByUserId", New Object() {CLng(userId)})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByIdReturn")> String Implements IUserControllerEJBBeanService.getUserById
         Dim results() As Object = Me.Invoke("getUserById", New Object() {CLng(userId), checkAccess})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserByExternalUserId(ByVal extUserId As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByExternalUserIdReturn")> String Implements IUserControllerEJBBeanService.getUserByExternalUserId
         Dim results() As Object = Me.Invoke("getUserByExternalUserId", New Object() {extUserId, CLng(hostId), checkAccess})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserByName(ByVal hostName As String, ByVal userName As String, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("getUserByNameReturn")> String Implements IUserControllerEJBBeanService.getUserByName
         Dim results() As Object = Me.Invoke("getUserByName", New Object() {hostName, userName, checkAccess})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserId() As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("getUserIdReturn")> Object Implements IUserControllerEJBBeanService.getUserId
         ' An array with upper bound -1 is empty, so the request carries no parameters, only
@@ -110,14 +109,14 @@ Public Class UserControllerEJBBeanService
         Return CType(results(0), Object)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserList(ByVal fromIRM As Boolean, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getUserListReturn")> String Implements IUserControllerEJBBeanService.getUserList
         Dim results() As Object = Me.Invoke("getUserList", New Object() {fromIRM, filter, blockStart, blockSize})
         Return CType(results(0), String)
     End Function
 
-    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com", ResponseNamespace:="http://ibm.com")>  _
     Public Function getUserListByGroupId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal groupId As Object, ByVal filter As String, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("getUserListByGroupIdReturn")> String Implements IUserControllerEJBBeanService.getUserListByGroupId
         Dim results() As Object = Me.Invoke("getUserListByGroupId", New Object() {CLng(groupId), filter, blockStart, blockSize})

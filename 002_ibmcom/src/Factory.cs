@@ -73,6 +73,7 @@ namespace ibm.com {
 
         private void initClientController(string serviceId) {
             string url = "http://" + m_serverNamePort + "/IRMWebServices/services/ClientControllerEJB";
+            invalidate();
             m_ClientController = new ClientControllerEJBService(serviceId, url);
         }
 
@@ -116,6 +117,7 @@ namespace ibm.com {
 
         public void login(string username, string password, string datasource, string host, string languageCode) {
             initClientController(getLoginManager().integrationLogin(username, password, datasource, host, languageCode));
+            isHostLogin = false;
             m_username = username;
             m_password = password;
             m_datasource = datasource;
@@ -137,6 +139,7 @@ namespace ibm.com {
 
         public void loginAndUpdatePassword(string username, string oldPassword, string newPassword, string datasource, string host, string languageCode) {
             initClientController(getLoginManager().integrationLoginAndUpdatePassword(username, oldPassword, newPassword, datasource, host, languageCode));
+            isHostLogin = false;
             m_username = username;
             m_password = newPassword;
             m_datasource = datasource;

@@ -157,5 +157,7 @@ Public Class JobTests
         Assert.Equal("getGroupByName desk clerks true", users.getGroupByName("desk", "clerks", True))
         Assert.Equal("getUserList true  0 10", users.getUserList(True, "", 0, 10))
         Assert.Equal("getUserById 42 true", users.getUserById("042", True))
+        Client.logout() ' the id goes with each call, so a closed session is refused
+        Assert.Throws(Of SoapException)(Function() users.getUserList(True, "", 0, 10))
     End Sub
 End Class

@@ -165,6 +165,8 @@ public class ControllerTests : StandIn {
         Assert.Equal("getAuditActionList <from>2026</from>", tools.getAuditActionList("<from>2026</from>"));
         long rule = tools.addAutoClassifyRule("<rule>*.pdf</rule>");
         Assert.Equal("<rule>*.pdf</rule>", tools.getAutoClassifyRuleByID(rule));
+        factory.logout(); // the serviceId goes with each call, so a closed session is refused
+        Assert.Throws<SoapException>(() => tools.getAuditActionList());
     }
 
     [Fact]
@@ -177,5 +179,7 @@ public class ControllerTests : StandIn {
         Assert.Equal("<list><group>clerks</group></list>", users.getGroupList(true, "", 0, 10, 1));
         users.deleteUser(user);
         Assert.Throws<SoapException>(() => users.getUserById(user, true));
+        factory.logout(); // the serviceId goes with each call, so a closed session is refused
+        Assert.Throws<SoapException>(() => users.getUserList(true, "", 0, 10));
     }
 }

@@ -34,11 +34,14 @@ public class SessionTests : StandIn {
     [Fact]
     public void ReLoginAfterHostLoginLogsInByHostAgain() {
         factory.login("jane", "one", DataSource, "desk", "en");
-        new LoginManagerEJBService("http://127.0.0.1:" + port + "/IRMWebServices/services/LoginManagerEJB")
-            .integrationLoginAndUpdatePassword("jane", "one", "two", DataSource, "desk", "en");
+        LoginManagerEJBService loginManager = new LoginManagerEJBService("http://127.0.0.1:" + port + "/IRMWebServices/services/LoginManagerEJB");
+        loginManager.integrationLoginAndUpdatePassword("jane", "one", "two", DataSource, "desk", "en");
         factory.hostLogin("jane-ext", "hostA", "jane", "hostpw", Archive, "<groups/>", "en");
         factory.reLogin(); // a login as jane with the password "one" would be refused
         Assert.Equal(Archive, factory.getCurrentDataSource());
+        factory.login("jane", "two", DataSource, "desk", "en");
+        loginManager.integrationLoginAndUpdatePassword("jane", "two", "three", DataSource, "desk", "en");
+        Assert.Throws<SoapException>(() => factory.reLogin()); // as jane with "two" again, not by host
     }
 
     [Fact]
@@ -79,6 +82,9 @@ public class SessionTests : StandIn {
     [Fact]
     public void ControllersAreKeptWithinOneLogin() {
         factory.login("jane", "one", DataSource, "desk", "en");
-        Assert.Same(factory.getQueryController(), factory.getQueryController());
+        QueryControllerEJBService first = factory.getQueryController();
+        Assert.Same(first, factory.getQueryController());
+        factory.login("john", "one", DataSource, "desk", "en");
+        Assert.NotEqual(first.irmHeader.serviceId, factory.getQueryController().irmHeader.serviceId);
     }
 }
