@@ -21,8 +21,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public long addExtension(
                 string xmlString) {
-            string service = "addExtension";
-            object[] results = this.Invoke(service, new object[1] { xmlString });
+            object[] results = this.Invoke("addExtension", new object[1] { xmlString });
             return ((long)(results[0]));
     }
     
@@ -30,24 +29,21 @@ namespace ibm.com {
             [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void deleteExtension(
                 long extensionID) {
-            string service = "deleteExtension";
-        this.Invoke(service, new object[] { extensionID});
+        this.Invoke("deleteExtension", new object[] { extensionID});
     }
     
         [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
             [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void updateExtension(
                 string xmlString) {
-            string service = "updateExtension";
-        this.Invoke(service, new object[] { xmlString});
+        this.Invoke("updateExtension", new object[] { xmlString});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getExtensionByID(
                 long extensionID) {
-            string service = "getExtensionByID";
-            object[] results = this.Invoke(service, new object[1] { extensionID });
+            object[] results = this.Invoke("getExtensionByID", new object[1] { extensionID });
             return ((string)(results[0]));
     }
     
@@ -55,8 +51,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getExtensionByName(
                 string className) {
-            string service = "getExtensionByName";
-            object[] results = this.Invoke(service, new object[1] { className });
+            object[] results = this.Invoke("getExtensionByName", new object[1] { className });
             return ((string)(results[0]));
     }
     
@@ -64,16 +59,14 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getExtensionsListByCompDef(
                 long compDefID) {
-            string service = "getExtensionsListByCompDef";
-            object[] results = this.Invoke(service, new object[1] { compDefID });
+            object[] results = this.Invoke("getExtensionsListByCompDef", new object[1] { compDefID });
             return ((string)(results[0]));
     }
 
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getExtensionsList() {
-            string service = "getExtensionsList";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getExtensionsList", new object[0]);
             return ((string)(results[0]));
     }
     
@@ -81,8 +74,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public int deleteAuditList(
                 string deleteList) {
-            string service = "deleteAuditList";
-            object[] results = this.Invoke(service, new object[1] { deleteList });
+            object[] results = this.Invoke("deleteAuditList", new object[1] { deleteList });
             return ((int)(results[0]));
     }
 
@@ -90,16 +82,14 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public int purgeAuditEntries(
                 string purgeClause) {
-            string service = "purgeAuditEntries";
-            object[] results = this.Invoke(service, new object[1] { purgeClause });
+            object[] results = this.Invoke("purgeAuditEntries", new object[1] { purgeClause });
             return ((int)(results[0]));
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getAuditActionList() {
-            string service = "getAuditActionList";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getAuditActionList", new object[0]);
             return ((string)(results[0]));
     }
     
@@ -108,8 +98,7 @@ namespace ibm.com {
         [System.Web.Services.WebMethodAttribute(MessageName="getAuditActionList1")]
     public string getAuditActionList(
                 string xml) {
-            string service = "getAuditActionList1";
-            object[] results = this.Invoke(service, new object[1] { xml });
+            object[] results = this.Invoke("getAuditActionList1", new object[1] { xml });
             return ((string)(results[0]));
     }
     
@@ -117,8 +106,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void setAuditActionList(
                 string actionList) {
-            string service = "setAuditActionList";
-        this.Invoke(service, new object[] { actionList});
+        this.Invoke("setAuditActionList", new object[] { actionList});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -127,16 +115,14 @@ namespace ibm.com {
                 long filePlanComponentId, 
                 long auditActionId, 
                 string message) {
-            string service = "addAuditEntry";
-        this.Invoke(service, new object[] { filePlanComponentId, auditActionId, message});
+        this.Invoke("addAuditEntry", new object[] { filePlanComponentId, auditActionId, message});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public long addAutoClassifyRule(
                 string AutoClassifyRuleXML) {
-            string service = "addAutoClassifyRule";
-            object[] results = this.Invoke(service, new object[1] { AutoClassifyRuleXML });
+            object[] results = this.Invoke("addAutoClassifyRule", new object[1] { AutoClassifyRuleXML });
             return ((long)(results[0]));
     }
     
@@ -144,24 +130,21 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void deleteAutoClassifyRule(
                 long autoClassifyRuleID) {
-            string service = "deleteAutoClassifyRule";
-        this.Invoke(service, new object[] { autoClassifyRuleID});
+        this.Invoke("deleteAutoClassifyRule", new object[] { autoClassifyRuleID});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getAutoClassifyRuleByID(
                 long autoClassifyRuleID) {
-            string service = "getAutoClassifyRuleByID";
-            object[] results = this.Invoke(service, new object[1] { autoClassifyRuleID });
+            object[] results = this.Invoke("getAutoClassifyRuleByID", new object[1] { autoClassifyRuleID });
             return ((string)(results[0]));
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getAutoClassifyRuleList() {
-            string service = "getAutoClassifyRuleList";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getAutoClassifyRuleList", new object[0]);
             return ((string)(results[0]));
     }
     
@@ -169,8 +152,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getAutoClassifyRuleListByFilePlanCompDefID(
                 long filePlanCompDefinitionID) {
-            string service = "getAutoClassifyRuleListByFilePlanCompDefID";
-            object[] results = this.Invoke(service, new object[1] { filePlanCompDefinitionID });
+            object[] results = this.Invoke("getAutoClassifyRuleListByFilePlanCompDefID", new object[1] { filePlanCompDefinitionID });
             return ((string)(results[0]));
     }
     
@@ -179,8 +161,7 @@ namespace ibm.com {
     public void updateAutoClassifyRule(
                 long autoClassifyRuleID, 
                 string autoClassifyRuleXML) {
-            string service = "updateAutoClassifyRule";
-        this.Invoke(service, new object[] { autoClassifyRuleID, autoClassifyRuleXML});
+        this.Invoke("updateAutoClassifyRule", new object[] { autoClassifyRuleID, autoClassifyRuleXML});
     }
     
 
@@ -189,16 +170,14 @@ namespace ibm.com {
     public void validateAutoClassifyRule(
                 long filePlanCompDefinitionID, 
                 string rulePatternXML) {
-            string service = "validateAutoClassifyRule";
-        this.Invoke(service, new object[] { filePlanCompDefinitionID, rulePatternXML});
+        this.Invoke("validateAutoClassifyRule", new object[] { filePlanCompDefinitionID, rulePatternXML});
     }
     
 
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getDatabaseVersion() {
-            string service = "getDatabaseVersion";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getDatabaseVersion", new object[0]);
             return ((string)(results[0]));
     }
     
@@ -206,8 +185,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public bool isPatternValid(
                 string pattern) {
-            string service = "isPatternValid";
-            object[] results = this.Invoke(service, new object[1] { pattern });
+            object[] results = this.Invoke("isPatternValid", new object[1] { pattern });
             return ((bool)(results[0]));
     }
     
@@ -216,8 +194,7 @@ namespace ibm.com {
     public bool isPatternValueValid(
                 string pattern, 
                 string value) {
-            string service = "isPatternValueValid";
-            object[] results = this.Invoke(service, new object[2] { pattern, value });
+            object[] results = this.Invoke("isPatternValueValid", new object[2] { pattern, value });
             return ((bool)(results[0]));
     }
     }

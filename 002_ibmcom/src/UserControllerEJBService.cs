@@ -19,16 +19,14 @@ namespace ibm.com {
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public long getUserActionMask() {
-            string service = "getUserActionMask";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getUserActionMask", new object[0]);
             return ((long)(results[0]));
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public long getUserId() {
-            string service = "getUserId";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getUserId", new object[0]);
             return ((long)(results[0]));
     }
     
@@ -36,16 +34,14 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void deleteUser(
                 long userId) {
-            string service = "deleteUser";
-        this.Invoke(service, new object[] { userId});
+        this.Invoke("deleteUser", new object[] { userId});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public long addUser(
                 string userXML) {
-            string service = "addUser";
-            object[] results = this.Invoke(service, new object[1] { userXML });
+            object[] results = this.Invoke("addUser", new object[1] { userXML });
             return ((long)(results[0]));
     }
     
@@ -54,8 +50,7 @@ namespace ibm.com {
     public string getUserById(
                 long userId, 
                 bool checkAccess) {
-            string service = "getUserById";
-            object[] results = this.Invoke(service, new object[2] { userId, checkAccess });
+            object[] results = this.Invoke("getUserById", new object[2] { userId, checkAccess });
             return ((string)(results[0]));
     }
     
@@ -65,8 +60,7 @@ namespace ibm.com {
                 string extUserId, 
                 long hostId, 
                 bool checkAccess) {
-            string service = "getUserByExternalUserId";
-            object[] results = this.Invoke(service, new object[3] { extUserId, hostId, checkAccess });
+            object[] results = this.Invoke("getUserByExternalUserId", new object[3] { extUserId, hostId, checkAccess });
             return ((string)(results[0]));
     }
     
@@ -76,8 +70,7 @@ namespace ibm.com {
                 string hostName, 
                 string userName, 
                 bool checkAccess) {
-            string service = "getUserByName";
-            object[] results = this.Invoke(service, new object[3] { hostName, userName, checkAccess });
+            object[] results = this.Invoke("getUserByName", new object[3] { hostName, userName, checkAccess });
             return ((string)(results[0]));
     }
     
@@ -88,8 +81,7 @@ namespace ibm.com {
                 string filter, 
                 int blockStart, 
                 int blockSize) {
-            string service = "getUserList";
-            object[] results = this.Invoke(service, new object[4] { fromIRM, filter, blockStart, blockSize });
+            object[] results = this.Invoke("getUserList", new object[4] { fromIRM, filter, blockStart, blockSize });
             return ((string)(results[0]));
     }
     
@@ -100,8 +92,7 @@ namespace ibm.com {
                 string filter, 
                 int blockStart, 
                 int blockSize) {
-            string service = "getUserListByGroupId";
-            object[] results = this.Invoke(service, new object[4] { groupId, filter, blockStart, blockSize });
+            object[] results = this.Invoke("getUserListByGroupId", new object[4] { groupId, filter, blockStart, blockSize });
             return ((string)(results[0]));
     }
     
@@ -109,8 +100,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void addUserGroupMemberList(
                 string xml) {
-            string service = "addUserGroupMemberList";
-        this.Invoke(service, new object[] { xml});
+        this.Invoke("addUserGroupMemberList", new object[] { xml});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -118,8 +108,7 @@ namespace ibm.com {
     public void resetUserPassword(
                 long userId, 
                 string password) {
-            string service = "resetUserPassword";
-        this.Invoke(service, new object[] { userId, password});
+        this.Invoke("resetUserPassword", new object[] { userId, password});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -128,8 +117,7 @@ namespace ibm.com {
                 long userId, 
                 string oldPassword, 
                 string newPassword) {
-            string service = "updateUserPassword";
-        this.Invoke(service, new object[] { userId, oldPassword, newPassword});
+        this.Invoke("updateUserPassword", new object[] { userId, oldPassword, newPassword});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -137,16 +125,14 @@ namespace ibm.com {
     public void updateUser(
                 long userId, 
                 string userXML) {
-            string service = "updateUser";
-        this.Invoke(service, new object[] { userId, userXML});
+        this.Invoke("updateUser", new object[] { userId, userXML});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void deleteUserGroupMemberList(
                 string xml) {
-            string service = "deleteUserGroupMemberList";
-        this.Invoke(service, new object[] { xml});
+        this.Invoke("deleteUserGroupMemberList", new object[] { xml});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -154,8 +140,7 @@ namespace ibm.com {
     public string getGroupById(
                 long groupId, 
                 bool checkAccess) {
-            string service = "getGroupById";
-            object[] results = this.Invoke(service, new object[2] { groupId, checkAccess });
+            object[] results = this.Invoke("getGroupById", new object[2] { groupId, checkAccess });
             return ((string)(results[0]));
     }
     
@@ -165,8 +150,7 @@ namespace ibm.com {
                 string extGroupId, 
                 long hostId, 
                 bool checkAccess) {
-            string service = "getGroupByExternalGroupId";
-            object[] results = this.Invoke(service, new object[3] { extGroupId, hostId, checkAccess });
+            object[] results = this.Invoke("getGroupByExternalGroupId", new object[3] { extGroupId, hostId, checkAccess });
             return ((string)(results[0]));
     }
     
@@ -176,8 +160,7 @@ namespace ibm.com {
                 string hostName, 
                 string groupName, 
                 bool checkAccess) {
-            string service = "getGroupByName";
-            object[] results = this.Invoke(service, new object[3] { hostName, groupName, checkAccess });
+            object[] results = this.Invoke("getGroupByName", new object[3] { hostName, groupName, checkAccess });
             return ((string)(results[0]));
     }
     
@@ -189,8 +172,7 @@ namespace ibm.com {
                 int blockStart, 
                 int blockSize, 
                 int groupType) {
-            string service = "getGroupList";
-            object[] results = this.Invoke(service, new object[5] { fromIRM, filter, blockStart, blockSize, groupType });
+            object[] results = this.Invoke("getGroupList", new object[5] { fromIRM, filter, blockStart, blockSize, groupType });
             return ((string)(results[0]));
     }
     
@@ -198,8 +180,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getGroupListByUserId(
                 long userId) {
-            string service = "getGroupListByUserId";
-            object[] results = this.Invoke(service, new object[1] { userId });
+            object[] results = this.Invoke("getGroupListByUserId", new object[1] { userId });
             return ((string)(results[0]));
     }
     
@@ -207,8 +188,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public long addGroup(
                 string groupXML) {
-            string service = "addGroup";
-            object[] results = this.Invoke(service, new object[1] { groupXML });
+            object[] results = this.Invoke("addGroup", new object[1] { groupXML });
             return ((long)(results[0]));
     }
     
@@ -216,8 +196,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void deleteGroup(
                 long groupId) {
-            string service = "deleteGroup";
-        this.Invoke(service, new object[] { groupId});
+        this.Invoke("deleteGroup", new object[] { groupId});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -225,8 +204,7 @@ namespace ibm.com {
     public void updateGroup(
                 long groupId, 
                 string groupXML) {
-            string service = "updateGroup";
-        this.Invoke(service, new object[] { groupId, groupXML});
+        this.Invoke("updateGroup", new object[] { groupId, groupXML});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -234,15 +212,13 @@ namespace ibm.com {
     public void addGroupList(
                 string groupListXml, 
                 string groupFieldXml) {
-            string service = "addGroupList";
-        this.Invoke(service, new object[] { groupListXml, groupFieldXml});
+        this.Invoke("addGroupList", new object[] { groupListXml, groupFieldXml});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getUserLocale() {
-            string service = "getUserLocale";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getUserLocale", new object[0]);
             return ((string)(results[0]));
     }
     
@@ -250,23 +226,20 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void setUserLocale(
                 string locale) {
-            string service = "setUserLocale";
-     this.Invoke(service, new object[] { locale});
+     this.Invoke("setUserLocale", new object[] { locale});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getEffectiveUserLocale() {
-            string service = "getEffectiveUserLocale";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getEffectiveUserLocale", new object[0]);
             return ((string)(results[0]));
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public string getEffectiveUserTimeZone() {
-            string service = "getEffectiveUserTimeZone";
-            object[] results = this.Invoke(service, new object[0]);
+            object[] results = this.Invoke("getEffectiveUserTimeZone", new object[0]);
             return ((string)(results[0]));
     }
     
@@ -274,8 +247,7 @@ namespace ibm.com {
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
     public void setUserTimeZone(
                 string timeZone) {
-            string service = "setUserTimeZone";
-        this.Invoke(service, new object[] { timeZone});
+        this.Invoke("setUserTimeZone", new object[] { timeZone});
     }
     
     [System.Web.Services.Protocols.SoapHeaderAttribute("irmHeader", Direction=System.Web.Services.Protocols.SoapHeaderDirection.In)]
@@ -283,8 +255,7 @@ namespace ibm.com {
     public void addUserList(
                 string userListXml, 
                 string userFieldXml) {
-            string service = "addUserList";
-        this.Invoke(service, new object[] { userListXml, userFieldXml});
+        this.Invoke("addUserList", new object[] { userListXml, userFieldXml});
     }
     }
 }
