@@ -26,7 +26,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void deleteDisposalAuthority(long disposalAuthorityId)
         {
-            object[] results = this.Invoke("deleteDisposalAuthority", new object[] {
+            this.Invoke("deleteDisposalAuthority", new object[] {
                         disposalAuthorityId});
         }
         
@@ -51,7 +51,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void updateDisposalAuthority(long disposalAuthorityId, string disposalAuthorityXML)
         {
-            object[] results = this.Invoke("updateDisposalAuthority", new object[] {
+            this.Invoke("updateDisposalAuthority", new object[] {
                         disposalAuthorityId,
                         disposalAuthorityXML});
         }
@@ -69,7 +69,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void addComponentToLifeCycleSuspension(long lifeCycleSuspensionID, long filePlanComponentID)
         {
-            object[] results = this.Invoke("addComponentToLifeCycleSuspension", new object[] {
+            this.Invoke("addComponentToLifeCycleSuspension", new object[] {
                         lifeCycleSuspensionID,
                         filePlanComponentID});
         }
@@ -87,7 +87,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void deleteLifeCycleSuspension(long lifeCycleSuspensionID)
         {
-            object[] results = this.Invoke("deleteLifeCycleSuspension", new object[] {
+            this.Invoke("deleteLifeCycleSuspension", new object[] {
                         lifeCycleSuspensionID});
         }
         
@@ -95,7 +95,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void removeComponentFromLifeCycleSuspension(long lifeCycleSuspensionID, long filePlanComponentID)
         {
-            object[] results = this.Invoke("removeComponentFromLifeCycleSuspension", new object[] {
+            this.Invoke("removeComponentFromLifeCycleSuspension", new object[] {
                         lifeCycleSuspensionID,
                         filePlanComponentID});
         }
@@ -139,7 +139,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void updateLifeCycleSuspension(long lifeCycleSuspensionID, string lifeCycleSuspensionXML)
         {
-            object[] results = this.Invoke("updateLifeCycleSuspension", new object[] {
+            this.Invoke("updateLifeCycleSuspension", new object[] {
                         lifeCycleSuspensionID,
                         lifeCycleSuspensionXML});
         }
@@ -157,7 +157,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void deleteLifeCyclePhaseDefinition(long lifeCyclePhaseDefinitionID)
         {
-            object[] results = this.Invoke("deleteLifeCyclePhaseDefinition", new object[] {
+            this.Invoke("deleteLifeCyclePhaseDefinition", new object[] {
                         lifeCyclePhaseDefinitionID});
         }
         
@@ -193,7 +193,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void updateLifeCyclePhaseDefinition(long lifeCyclePhaseDefinitionID, string lifeCyclePhaseDefinitionXML)
         {
-            object[] results = this.Invoke("updateLifeCyclePhaseDefinition", new object[] {
+            this.Invoke("updateLifeCyclePhaseDefinition", new object[] {
                         lifeCyclePhaseDefinitionID,
                         lifeCyclePhaseDefinitionXML});
         }
@@ -211,7 +211,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void deleteLifeCycleManagementCode(long lifeCycleManagementCodeID)
         {
-            object[] results = this.Invoke("deleteLifeCycleManagementCode", new object[] {
+            this.Invoke("deleteLifeCycleManagementCode", new object[] {
                         lifeCycleManagementCodeID});
         }
         
@@ -238,7 +238,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void updateLifeCycleManagementCode(long lifeCycleManagementCodeID, string lifeCycleManagementCodeXML)
         {
-            object[] results = this.Invoke("updateLifeCycleManagementCode", new object[] {
+            this.Invoke("updateLifeCycleManagementCode", new object[] {
                         lifeCycleManagementCodeID,
                         lifeCycleManagementCodeXML});
         }
@@ -275,7 +275,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void setLifeCycleManagementCodePhasePermissionList(long lifeCycleCodePhaseID, string phasePermissionListXML)
         {
-            object[] results = this.Invoke("setLifeCycleManagementCodePhasePermissionList", new object[] {
+            this.Invoke("setLifeCycleManagementCodePhasePermissionList", new object[] {
                         lifeCycleCodePhaseID,
                         phasePermissionListXML});
         }
@@ -284,7 +284,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void deleteLifeCycleManagementCodePhasePermissionList(long lifeCycleCodePhaseID, string phasePermissionListXML)
         {
-            object[] results = this.Invoke("deleteLifeCycleManagementCodePhasePermissionList", new object[] {
+            this.Invoke("deleteLifeCycleManagementCodePhasePermissionList", new object[] {
                         lifeCycleCodePhaseID,
                         phasePermissionListXML});
         }
@@ -293,7 +293,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void changeLifeCycleManagementCodePhasePermissionList(long lifeCycleCodePhaseID, string phasePermissionListXML)
         {
-            object[] results = this.Invoke("changeLifeCycleManagementCodePhasePermissionList", new object[] {
+            this.Invoke("changeLifeCycleManagementCodePhasePermissionList", new object[] {
                         lifeCycleCodePhaseID,
                         phasePermissionListXML});
         }
@@ -323,7 +323,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void setLifeCycleDateList(long lifeCycleCodeID, string lifeCycleDateList)
         {
-            object[] results = this.Invoke("setLifeCycleDateList", new object[] {
+            this.Invoke("setLifeCycleDateList", new object[] {
                         lifeCycleCodeID,
                         lifeCycleDateList});
         }
@@ -332,7 +332,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void setLifeCycleDate(long lifeCycleCodeID, long attributeID)
         {
-            object[] results = this.Invoke("setLifeCycleDate", new object[] {
+            this.Invoke("setLifeCycleDate", new object[] {
                         lifeCycleCodeID,
                         attributeID});
         }
@@ -350,7 +350,7 @@ namespace ibm.com
         [System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace="http://ibm.com", ResponseNamespace="http://ibm.com")]
         public void deleteLifeCycleDate(long lifeCycleCodeID, long attributeID)
         {
-            object[] results = this.Invoke("deleteLifeCycleDate", new object[] {
+            this.Invoke("deleteLifeCycleDate", new object[] {
                         lifeCycleCodeID,
                         attributeID});
         }
