@@ -36,10 +36,7 @@ Public Class SecurityManagementControllerEJBBeanService
     ''' </summary>
     Public Sub New()
         MyBase.New
-        ' The two string pieces join into one unbroken URL. The split falls inside a path
-        ' segment, so any edit must keep them adjacent with nothing in between.
-        Me.Url = "http://irmserver.example:9080/IRMWebServices/services/SecurityManagementControlle"& _
-            "rEJBBean"
+        Me.Url = "http://irmserver.example:9080/IRMWebServices/services/SecurityManagementControllerEJBBean"
     End Sub
     
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
