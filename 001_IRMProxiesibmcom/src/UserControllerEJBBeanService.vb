@@ -106,7 +106,7 @@ Public Class UserControllerEJBBeanService
         ' The return is left untyped because the reply's declared type decides what the
         ' serializer produces. The IDispatch marshaling applies only when this is called
         ' through COM.
-        Return CType(results(0), Object)
+        Return results(0)
     End Function
 
     <System.Web.Services.Protocols.SoapHeaderAttribute("id", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
